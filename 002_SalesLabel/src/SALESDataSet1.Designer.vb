@@ -370,16 +370,16 @@ Public Class SALESDataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            Me.column注文番号 = MyBase.Columns("注文番号")
-            Me.column氏名 = MyBase.Columns("氏名")
+            Me.column注文番号 = MyBase.Columns("受注番号")
+            Me.column氏名 = MyBase.Columns("名前")
             Me.column住所 = MyBase.Columns("住所")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.column注文番号 = New Global.System.Data.DataColumn("注文番号", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.column注文番号 = New Global.System.Data.DataColumn("受注番号", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column注文番号)
-            Me.column氏名 = New Global.System.Data.DataColumn("氏名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.column氏名 = New Global.System.Data.DataColumn("名前", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column氏名)
             Me.column住所 = New Global.System.Data.DataColumn("住所", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column住所)
