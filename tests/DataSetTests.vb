@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Xml.Serialization
-
 Public Class DataSetTests
 
     Private Shared Function NewOrders() As SALESDataSet1
