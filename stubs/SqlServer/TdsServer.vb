@@ -146,9 +146,14 @@ Public Class TdsServer
             Dim n As Integer = Math.Min(packetSize - 8, data.Length - offset)
             Dim last As Boolean = offset + n >= data.Length
             Dim length As Integer = n + 8
-            Dim header As Byte() = {PacketReply, CByte(If(last, 1, 0)), CByte((length >> 8) And &HFF), CByte(length And &HFF), 0, 0, CByte(id And &HFF), 0}
-            stream.Write(header, 0, header.Length)
-            stream.Write(data, offset, n)
+            Dim packet(length - 1) As Byte
+            packet(0) = PacketReply
+            packet(1) = CByte(If(last, 1, 0))
+            packet(2) = CByte((length >> 8) And &HFF)
+            packet(3) = CByte(length And &HFF)
+            packet(6) = CByte(id And &HFF)
+            Array.Copy(data, offset, packet, 8, n)
+            stream.Write(packet, 0, length)
             offset += n
             id += 1
             If last Then Exit Do
