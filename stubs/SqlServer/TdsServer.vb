@@ -31,7 +31,7 @@ Public Class TdsServer
     Public Sub Start()
         Using db As SqliteConnection = OpenDatabase()
             Using check As SqliteCommand = db.CreateCommand()
-                check.CommandText = "SELECT count(*) FROM dbo.sqlite_master WHERE type = 'table' AND name = @name"
+                check.CommandText = "SELECT count(*) FROM dbo.sqlite_master WHERE name = @name"
                 check.Parameters.AddWithValue("@name", "SALES")
                 If CLng(check.ExecuteScalar()) = 0 Then
                     Using create As SqliteCommand = db.CreateCommand()
@@ -96,7 +96,8 @@ Public Class TdsServer
                             db = OpenDatabase()
                             WriteLoginAnswer(w)
                         Case PacketBatch
-                            Execute(db, Encoding.Unicode.GetString(data, SkipHeaders(data), data.Length - SkipHeaders(data)), New List(Of SqliteParameter)(), TokenDone, w)
+                            Dim start As Integer = SkipHeaders(data)
+                            Execute(db, Encoding.Unicode.GetString(data, start, data.Length - start), New List(Of SqliteParameter)(), TokenDone, w)
                         Case PacketRpc
                             ExecuteRpc(db, data, w)
                         Case Else
