@@ -70,8 +70,9 @@ Public Class TdsServer
                 worker.Start()
             Loop
         Catch ex As SocketException
-            ' the listener was stopped
-        Catch ex As ObjectDisposedException
+            ' the listener was stopped while waiting
+        Catch ex As InvalidOperationException
+            ' the listener was stopped before the wait began (ObjectDisposedException is one too)
         End Try
     End Sub
 
